@@ -19,7 +19,6 @@ Partial Public Class Form1
     Private narabe As Integer
     Private Koma As Integer
     Private AB As Integer
-    Private Flag2 As Integer
     Private Tj As Integer
     Private i As Integer
     Private j As Integer
@@ -56,6 +55,15 @@ Partial Public Class Form1
 
     Private Declare Function midiOutGetNumDevs Lib "winmm" Alias "midiOutGetNumDevs" () As Short
     Private Declare Function midiOutOpen Lib "winmm.dll" Alias "midiOutOpen" (ByRef LphMidiOut As Integer, ByVal uDeviceID As Integer, ByVal dwCallback As Integer, ByVal dwInstance As Integer, ByVal dwFlags As Integer) As Integer
+    Private Declare Function midiOutShortMsg Lib "winmm.dll" Alias "midiOutShortMsg" (ByVal hMidiOut As Integer, ByVal dwMsg As Integer) As Integer
+    Private Declare Function midiOutClose Lib "winmm.dll" Alias "midiOutClose" (ByVal hMidiOut As Integer) As Integer
+
+    ''' <summary>
+    ''' The machine's millisecond tick count, polled by sleep.
+    ''' </summary>
+    Private Function GetTickCount() As Integer
+        Return Environment.TickCount
+    End Function
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

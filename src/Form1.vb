@@ -123,10 +123,18 @@ Partial Public Class Form1
     Dim pos(24, 24, 24), PieceAbox(3, 2), PieceBbox(3, 2), PieceCbox(3, 2), r(9), PieceA1box(3, 2), PieceA2box(3, 2), PieceA3box(3, 2) As Integer
     Dim TMR As Integer = 0
     ''' <summary>
-    ''' ReadOnly fixes only the array reference. Its 25 × 10 elements can still be written.
+    ''' btnSTART_MouseDown assigns the neighbour table to intNextpoint at every start. intComppoint
+    ''' is ReadOnly, which fixes only the array reference: its 25 × 10 elements can still be written.
     ''' </summary>
-    ReadOnly intNextpoint(24, 9) As Integer '各点の動かせる位置を調べる
+    Dim intNextpoint(24, 9) As Integer '各点の動かせる位置を調べる
     ReadOnly intComppoint(24, 9) As Integer 'PC用
     Dim kougekiten(6), ptba(1), ptbb(1), ptbc(1), ptbd(1), ptbe(1), ptbf(1), ptbg(1), ptbh(1) As Integer
+
+    'Search, scoring and move state
+    Dim A1, A2, Anokori, Atcabl, B1, B2, Bnokori, C1, C2, CrownBscore, Knokori, Kzennokori, PD, PE, PF, PG, PH, PPA, PPB, PTfirst, PTsecd, PTthrd As Integer
+    Dim ai, aite, aj, atcdflg, atcflg, bi, bj, bk, bl2, ci, cj, ck, crownscore, crscore, di, dj, dk, domimaxscore, ei, ej, ek, fi, finalscore, fj, fk, flag3, gi, gj, gk As Integer
+    Dim hirascore, hscore, iniscore, kakutokuten, karimaxscore, kariscore, karistep, kenseiten, kikenflg, kikenscore, kougeki, maxscore, midscore, na, nxtp, p As Integer
+    Dim pt0, pt1, pt2, pt3, pt4, pt5, pt6, pt7, pt8, pt9, pt10, pt11, pt12, pt13, ptB1, ptB2 As Integer
+    Dim sa, sbs, score, seigenkoma, stpflg, stpp, ta, test, tobi, vicflg, w, wflg, winflg, xi, xj, yi, ym, yn, zennokoriima, zennokorimae, zero, zeroBA, zerocount As Integer
 
 End Class
