@@ -485,6 +485,12 @@ Partial Public Class Form1
                 Case 10 '吊る際の条件分岐
                     a = (intNextpoint(pt9, 2) - n) * (intNextpoint(pt9, 3) - n) * (intNextpoint(pt9, 4) - n) * (intNextpoint(pt9, 5) - n)
                     b = (intNextpoint(pt9, 6) - n) * (intNextpoint(pt9, 7) - n) * (intNextpoint(pt9, 8) - n) * (intNextpoint(pt9, 9) - n)
+                    If (a > 100) Then
+                        a = 100
+                    End If
+                    If (b > 100) Then
+                        b = 100
+                    End If
                     If (PA = 1 Or PA = 2 Or PA = 3) Then
                         If (a * b = 0 And (KindA(n) = (PA + 1) Mod 3 + 11 Or KindA(n) = 18) And zero > 0) Then
                             Call catch_piece(n)
@@ -524,6 +530,12 @@ Partial Public Class Form1
                     Else
                         a = (intNextpoint(pt10, 2) - n) * (intNextpoint(pt10, 3) - n) * (intNextpoint(pt10, 4) - n) * (intNextpoint(pt10, 5) - n)
                         b = (intNextpoint(pt10, 6) - n) * (intNextpoint(pt10, 7) - n) * (intNextpoint(pt10, 8) - n) * (intNextpoint(pt10, 9) - n)
+                        If (a > 100) Then
+                            a = 100
+                        End If
+                        If (b > 100) Then
+                            b = 100
+                        End If
                         If (a * b) = 0 And (n - pt9) ^ 2 > 0 And KindA(n) = 0 Then
                             Call jump(n)
                             pt11 = n
@@ -566,6 +578,12 @@ Partial Public Class Form1
                 Case 12 '吊る際の条件分岐
                     a = (intNextpoint(pt11, 2) - n) * (intNextpoint(pt11, 3) - n) * (intNextpoint(pt11, 4) - n) * (intNextpoint(pt11, 5) - n)
                     b = (intNextpoint(pt11, 6) - n) * (intNextpoint(pt11, 7) - n) * (intNextpoint(pt11, 8) - n) * (intNextpoint(pt11, 9) - n)
+                    If (a > 100) Then
+                        a = 100
+                    End If
+                    If (b > 100) Then
+                        b = 100
+                    End If
                     If (PA = 1 Or PA = 2 Or PA = 3) Then
                         If (a * b = 0 And (KindA(n) = (PA + 1) Mod 3 + 11 Or KindA(n) = 18) And zero > 0) Then
                             Call catch_piece(n)
@@ -605,6 +623,12 @@ Partial Public Class Form1
                     Else
                         a = (intNextpoint(pt12, 2) - n) * (intNextpoint(pt12, 3) - n) * (intNextpoint(pt12, 4) - n) * (intNextpoint(pt12, 5) - n)
                         b = (intNextpoint(pt12, 6) - n) * (intNextpoint(pt12, 7) - n) * (intNextpoint(pt12, 8) - n) * (intNextpoint(pt12, 9) - n)
+                        If (a > 100) Then
+                            a = 100
+                        End If
+                        If (b > 100) Then
+                            b = 100
+                        End If
                         If (a * b) = 0 And (n - pt11) ^ 2 > 0 And KindA(n) = 0 Then
                             Call jump(n)
                             pt13 = n
