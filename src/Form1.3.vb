@@ -461,7 +461,7 @@ Next
     ''' Starts a new game. It clears the win, loss and draw counts and the per-side totals, restores
     ''' KindA from KindD, and redraws the board.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         RichTextBox1.Visible = False
         Tj = 20
         Awin = 0

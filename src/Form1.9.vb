@@ -171,19 +171,19 @@ Partial Public Class Form1
         If RadioButton2.Checked Then lvl = 2
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked Then lvl = 3
     End Sub
 
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         If RadioButton4.Checked Then narabe = 1
     End Sub
 
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         If RadioButton5.Checked Then narabe = 2
     End Sub
     
-    Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
         RichTexthelp.Visible = True
         RichTexthelp.Text = " "
         RichTexthelp.Text = "バージョン　1.00" & ControlChars.CrLf & "本ソフトの著作権は一部の駒の図柄を除いてすべて作者に帰属します。" & ControlChars.CrLf & "本ゲーム盤の意匠は登録が完了しております。 無断使用はご遠慮ください" & ControlChars.CrLf & _
@@ -192,11 +192,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
         RichTexthelp.Visible = False
     End Sub
 
-    Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
         RichTexthelp.Visible = True
         RichTexthelp.Text = " "
         RichTexthelp.Text = "Version　1.00" & ControlChars.CrLf & "All contents of this software except some piece images are author's copyright" & ControlChars.CrLf & _
@@ -205,15 +205,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
         RichTexthelp.Visible = False
     End Sub
 
-    Private Sub MenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
         RichTexthelp.Visible = False
     End Sub
 
-    Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
         ' These locals hide the fields of the same names, so help lookups leave the saved score
         ' path untouched.
         Dim strLine As String, fnum As Integer, curdir1 As String, fname2 As String, curdir22 As String
@@ -240,11 +240,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
         RichTexthelp.Visible = False
     End Sub
 
-    Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
         Dim strLine As String, fnum As Integer, curdir1 As String, fname2 As String, curdir22 As String
 
         fnum = FreeFile()
@@ -264,7 +264,7 @@ Partial Public Class Form1
         FileClose(fnum)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' lang 1 means Japanese labels and lang 2 means English. MenuItem14_Click restores labels
         ' by calling these handlers with those codes.
         lang = 2
@@ -286,7 +286,7 @@ Partial Public Class Form1
         Checksound.Text = "Sound"
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         lang = 1
 
         BtnFix1.Text = "確定"
@@ -309,7 +309,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
         ' LastRec runs first so lang, narabe, lvl and Sc hold the restored values before the
         ' controls are set from them.
         LastRec()
@@ -367,7 +367,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
         MenuItem14_Click(sender, e)
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem28_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem28_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
 
         ' Each value is stored shifted by its own offset, so a reader must subtract 19, 45, 10 and
         ' 25. For example, lang 2 is written as 21.
@@ -414,7 +414,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
 
 
         ' This writes the same file layout as MenuItem28_Click_1, so both must change together or
@@ -445,12 +445,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuQuit.Click
         Me.Close()
 
     End Sub
 
-    Private Sub MenuEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuEnd.Click
         Me.Close()
     End Sub
 
