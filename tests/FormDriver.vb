@@ -56,6 +56,24 @@ Friend Module FormDriver
         Raise(c, "OnClick")
     End Sub
 
+    Private Declare Function dup Lib "libc" (ByVal fd As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (ByVal oldfd As Integer, ByVal newfd As Integer) As Integer
+
+    ''' <summary>What the MIDI stand-in prints on standard error while the action runs.</summary>
+    Function MidiMessages(action As Action) As String
+        Dim file = Path.GetTempFileName()
+        Using out As New FileStream(file, FileMode.Create)
+            Dim saved = dup(2)
+            dup2(out.SafeFileHandle.DangerousGetHandle().ToInt32(), 2)
+            Try
+                action()
+            Finally
+                dup2(saved, 2)
+            End Try
+        End Using
+        Return IO.File.ReadAllText(file)
+    End Function
+
     ''' <summary>Clicks board squares in turn.</summary>
     Sub ClickSquares(f As Form1, ParamArray squares As Integer())
         For Each n In squares

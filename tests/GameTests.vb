@@ -37,6 +37,19 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Sub WithSoundCheckedEachClickPlaysNotes()
+        Using f = StartedForm()
+            f.Checksound.Checked = True
+            ' Picking a piece sounds notes 36 and 48 above middle C: note on, velocity 127.
+            Dim played = MidiMessages(Sub() ClickSquares(f, 17))
+            Assert.Contains("status 90 data 96 127", played)
+            Assert.Contains("status 90 data 108 127", played)
+            f.Checksound.Checked = False
+            Assert.DoesNotContain(" 127", MidiMessages(Sub() ClickSquares(f, 12)))
+        End Using
+    End Sub
+
+    <Fact>
     Sub PlayerStepsTakesAndJumpsWhileAClickAgainstTheRulesChangesNothing()
         Using f = StartedForm()
             LayOut(f, 20, 1, 24, 8, 10, 13, 4, 18, 0, 11, 1, 12)
