@@ -59,11 +59,13 @@ Public Class ControlTests
     End Sub
 
     <Fact>
-    Sub EachLanguageButtonSwitchesTheLabels()
+    Sub EachLanguageButtonSwitchesTheLabelsAndTheMessages()
         Using f = NewForm()
             f.Button2.PerformClick()
             Assert.Equal({"START", "Fix", "Score Clear", "Retry!"}, {f.btnSTART.Text, f.BtnFix1.Text, f.BtnFix2.Text, f.Button4.Text})
-            Assert.Equal(2, Field(f, "lang"))
+            MouseDown(f.btnSTART)
+            GameTests.WinByTakingTheCrown(f)
+            Assert.Equal(" You won!", f.RichTextBox1.Text)
             f.Button3.PerformClick()
             Assert.Equal({"開始", "確定", "点数消去", "もう一度!"}, {f.btnSTART.Text, f.BtnFix1.Text, f.BtnFix2.Text, f.Button4.Text})
             Assert.Equal(1, Field(f, "lang"))
