@@ -5,8 +5,8 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives a real Form1 as a player does: through its controls' events. Private state is read and,
-''' to lay out a position, written by name.
+''' Drives a real Form1 as a player does: through its controls' events. Private state is read by
+''' name, and a position is laid out by writing the board.
 ''' </summary>
 Friend Module FormDriver
     Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
@@ -25,10 +25,6 @@ Friend Module FormDriver
     Function Field(f As Form1, name As String) As Object
         Return GetType(Form1).GetField(name, Flags).GetValue(f)
     End Function
-
-    Sub SetField(f As Form1, name As String, value As Object)
-        GetType(Form1).GetField(name, Flags).SetValue(f, value)
-    End Sub
 
     ''' <summary>The board: the piece code on each square 0 to 24, 0 for empty.</summary>
     Function Board(f As Form1) As Integer()
