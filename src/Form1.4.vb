@@ -315,8 +315,8 @@ Partial Public Class Form1
                 Case 9
                     Tg = 3
             End Select
+            flag1 = 1
         End If
-        flag1 = 1
         RichTextBox1.Visible = False
     End Sub
     Private Sub PicBox0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
@@ -352,7 +352,9 @@ PicBox16.Click, PicBox17.Click, PicBox18.Click, PicBox19.Click, PicBox20.Click, 
             ElseIf Tj = 17 Then
                 BtnFix1_MouseDown(sender, e)
                 sleep(sl)
-                ' After the computer's last two pieces, the full starting layout is saved.
+            ElseIf Tj = 20 And flag1 = 0 Then
+                ' Piece_Arrange has just put down the player's tenth piece, so the full starting
+                ' layout is saved.
                 For i = 0 To 24
                     KindD(i) = KindA(i)
                 Next

@@ -52,9 +52,14 @@ Public Class ControlTests
             Assert.Equal(0, pcTray())
             Assert.Equal(10, Board(f).Take(10).Count(Function(k) k > 10))
             Assert.Equal(10, Board(f).Skip(15).Count(Function(k) k > 0 And k < 9))
+            Dim arranged = Board(f).ToArray()
             ClickSquares(f, 15, 10)
             Assert.Equal(0, Board(f)(15))
             Assert.InRange(Board(f)(10), 1, 8)
+            ' もう一度! after the PC's answer puts back all twenty arranged pieces.
+            MouseDown(f.BtnFix1)
+            f.Button4.PerformClick()
+            Assert.Equal(arranged, Board(f))
         End Using
     End Sub
 

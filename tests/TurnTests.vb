@@ -26,6 +26,18 @@ Public Class TurnTests
     End Sub
 
     <Fact>
+    Sub AClickOnThePlayersTrayAfterThePcHasAnsweredLeavesTheBoardPlayable()
+        Using f = GameTests.StartedForm()
+            LayOut(f, 0, 18, 1, 11, 2, 12, 3, 13, 21, 3, 22, 2, 23, 1, 24, 8)
+            ClickSquares(f, 21, 16)
+            MouseDown(f.BtnFix1)
+            Click(f.PicA0)
+            ClickSquares(f, 22, 17)
+            Assert.Equal({0, 2}, {Board(f)(22), Board(f)(17)})
+        End Using
+    End Sub
+
+    <Fact>
     Sub ThePcTakesThePlayersCrownAndWins()
         Using f = GameTests.StartedForm()
             ' 11 on 10 steps to 15, takes the crown on 20 and jumps on to 16 or 21.
