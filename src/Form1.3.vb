@@ -488,6 +488,13 @@ Next
         sb5 = 0
         sb6 = 0
         sb7 = 0
+        For i = 0 To 3
+            For j = 0 To 2
+                PieceA1box(i, j) = 50
+                PieceA2box(i, j) = 50
+                PieceA3box(i, j) = 50
+            Next
+        Next
 
         ' Level returns to the saved lvl only while the first win/loss marker for A has no image.
         ' Otherwise the current Level carries into the new game.

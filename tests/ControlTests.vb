@@ -15,6 +15,10 @@ Public Class ControlTests
             f.Button4.PerformClick()
             Assert.Equal(start, Board(f))
             Assert.Equal(1, Field(f, "Flag2"))
+            ' The same move again is a move, not a frozen player.
+            ClickSquares(f, 17, 12)
+            MouseDown(f.BtnFix1)
+            Assert.NotEqual("身動きできませんあなたの負けです", f.RichTextBox1.Text)
         End Using
     End Sub
 
