@@ -72,6 +72,8 @@ Public Class GameTests
             WinByTakingTheCrown(f)
             Assert.Equal(1, Field(f, "Awin"))
             Assert.Equal("あなたの勝ちです", f.RichTextBox1.Text)
+            ' The capture of the crown is recorded in the trail, as any capture is.
+            Assert.Equal(10, DirectCast(Field(f, "Tou"), Integer())(2))
             Assert.Same(f.WCbox.Image, f.WLpboxA1.Image)
             Assert.Same(f.BCbox.Image, f.WLpboxB1.Image)
             Assert.Null(f.WLpboxA2.Image)
