@@ -124,7 +124,7 @@ Partial Public Class Form1
     End Sub
     Private Sub midi_on(ByVal n As Integer)
         Dim dwMsg As Int32 = &H73C
-        Dim retval As Integer = midiOutShortMsg(hMidiOut, dwMsg)
+        Dim retval As Integer
 
         ' MIDI short message packed low byte first: status &H90 (note on, channel 1), note &H3C +
         ' n, velocity &H7F. For n = 2 this gives &H7F3E90, note 62 at velocity 127. n above 67
@@ -134,9 +134,9 @@ Partial Public Class Form1
   End Sub
     Private Sub btnInst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInst.Click
         Dim v As Integer
-        ' The text is converted implicitly, so non-numeric text throws here. Values outside 0 to
-        ' 127 spill into the next message byte.
-        v = txtInst.Text
+        ' Val gives 0 for blank or non-numeric text. Values outside 0 to 127 spill into the next
+        ' message byte.
+        v = Val(txtInst.Text)
         Dim retval As Integer
         ' &HC0 is a program change on channel 1, and the instrument number goes in the second
         ' byte.

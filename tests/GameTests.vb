@@ -44,8 +44,19 @@ Public Class GameTests
             Dim played = MidiMessages(Sub() ClickSquares(f, 17))
             Assert.Contains("status 90 data 96 127", played)
             Assert.Contains("status 90 data 108 127", played)
+            ' Every message starts with a status byte, never a data byte.
+            Assert.DoesNotMatch("status [0-7]", played)
             f.Checksound.Checked = False
             Assert.DoesNotContain(" 127", MidiMessages(Sub() ClickSquares(f, 12)))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub TheInstrumentButtonSendsAProgramChangeAndBlankTextSendsProgramZero()
+        Using f = NewForm()
+            Assert.Contains("status C0 data 94 0", MidiMessages(Sub() Click(f.btnInst)))
+            f.txtInst.Text = ""
+            Assert.Contains("status C0 data 0 0", MidiMessages(Sub() Click(f.btnInst)))
         End Using
     End Sub
 
