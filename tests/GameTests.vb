@@ -131,15 +131,21 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Sub ACrownTakesFourInAChainAndAMisclickDeepInTheChainChangesNothing()
+    Sub ACrownTakesSixInAChainAndAMisclickDeepInTheChainChangesNothing()
         Using f = StartedForm()
-            LayOut(f, 20, 8, 10, 11, 6, 12, 8, 13, 14, 11, 2, 18, 0, 12, 4, 13)
+            LayOut(f, 20, 8, 10, 11, 6, 12, 8, 13, 14, 11, 2, 18, 0, 12, 4, 13, 24, 12, 22, 13)
             ClickSquares(f, 20, 15, 10, 11, 6, 7, 8, 13, 14, 19)
             Assert.Equal(10, Field(f, "st"))
             Assert.Equal(8, Board(f)(19))
-            ClickSquares(f, 0, 21)
-            Assert.Equal(10, Field(f, "st"))
-            Assert.Equal(12, Board(f)(0))
+            ' A click far from the crown, in the fifth and sixth capture and jump states.
+            For Each fifthAndSixth In {({0, 21}, 24), ({0}, 23), ({0}, 22), ({0}, 21)}
+                Dim st = Field(f, "st")
+                ClickSquares(f, fifthAndSixth.Item1)
+                Assert.Equal(st, Field(f, "st"))
+                ClickSquares(f, fifthAndSixth.Item2)
+                Assert.Equal(st + 1, Field(f, "st"))
+            Next
+            Assert.Equal({12, 8, 0, 0}, {Board(f)(0), Board(f)(21), Board(f)(22), Board(f)(24)})
             Assert.Equal(0, Field(f, "Awin"))
         End Using
     End Sub
