@@ -707,7 +707,7 @@ Partial Public Class Form1
         PieceBbox(ai, aj) = PieceAbox(bi, bj)
         Stp(j) = PieceAbox(bi, bj)
         KindA(PieceBbox(ai, aj)) = PA
-        KindA(PieceAbox(bi, bj)) = 50
+        PieceAbox(bi, bj) = 50
         ' Taking the piece in PieceAbox(bi, bj) scores a fixed 200000 and sets winflg. The loop
         ' below only extends the path by one empty square.
         midscore = 200000
