@@ -89,16 +89,15 @@ Partial Public Class Form1
         Dim n As Short
         Dim rc As Integer
         n = midiOutGetNumDevs()
-        ' With no MIDI device the handler exits here. midiOutOpen is then never called, and none
-        ' of the settings below are applied, so those fields keep zero rather than lang 1 and
-        ' narabe 2.
+        ' With no MIDI device midiOutOpen is never called; the settings below are applied either
+        ' way.
         If n = 0 Then
             MessageBox.Show("MIDI音源を使用できません", "デジタルピアノ", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            Exit Sub
+        Else
+            ' Device ID -1 selects the MIDI mapper. The handle comes back through hMidiOut by
+            ' reference.
+            rc = midiOutOpen(hMidiOut, -1, 0, 0, 0)
         End If
-        ' Device ID -1 selects the MIDI mapper. The handle comes back through hMidiOut by
-        ' reference.
-        rc = midiOutOpen(hMidiOut, -1, 0, 0, 0)
         RichTextBox3.Visible = False
         RichTextBox1.Visible = False
         Koma = 0

@@ -456,6 +456,7 @@ PicB8.Click, PicB9.Click
             b.MakeTransparent(Color.White)
             g.DrawImage(b, 0, 0, PBox(n).Width, PBox(n).Height)
             g.Dispose()
+            b.Dispose()
             PictBox1.Image = Nothing
             Tj = Tj + 1
             flag1 = 0
@@ -475,6 +476,7 @@ PicB8.Click, PicB9.Click
             b.MakeTransparent(Color.White)
             g.DrawImage(b, 0, 0, PBox(n).Width, PBox(n).Height)
             g.Dispose()
+            b.Dispose()
             PictBox1.Image = Nothing
             flag1 = 0
             make_Table()
@@ -695,9 +697,9 @@ p1:
                     If Kzennokori < 10 Then
                         For i = 0 To 3
                             For j = 0 To 2
-                                PieceA1box(i, j) = PieceAbox(i, j)
-                                PieceA2box(i, j) = PieceA1box(i, j)
                                 PieceA3box(i, j) = PieceA2box(i, j)
+                                PieceA2box(i, j) = PieceA1box(i, j)
+                                PieceA1box(i, j) = PieceAbox(i, j)
                             Next
                         Next
                     End If

@@ -127,7 +127,7 @@ Partial Public Class Form1
                             RichTextBox2.Visible = True
                         Case 2
                             Select Case Level
-                                Case 1
+                                Case 1 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "あなたは十両級の実力です。"
                                 Case 2 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "あなたは前頭九枚目級の実力です。 "
                                 Case 3 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "あなたは前頭八枚目級の実力です。"
                             End Select
@@ -199,7 +199,7 @@ Partial Public Class Form1
                             RichTextBox2.Visible = True
                         Case 10
                             Select Case Level
-                                Case 1
+                                Case 1 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "You are " + ControlChars.NewLine + "' MAEGASHIRA　3rd'/Rank No. 3 in the finalist "
                                 Case 2 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "You are " + ControlChars.NewLine + "'Highest MAEGASHIRA'/Rank No. 1 in the finalist "
                                 Case 3 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "You are " + ControlChars.NewLine + "'KOMUSUBI'/5th Champion !!! " : Koma = 1
                             End Select
@@ -255,7 +255,7 @@ Partial Public Class Form1
                             RichTextBox2.Visible = True
                         Case 2
                             Select Case Level
-                                Case 1
+                                Case 1 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "You are" + ControlChars.NewLine + " 'JYUURYOU'/Preliminary class  "
                                 Case 2 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "You are" + ControlChars.NewLine + " 'MAEGASHIRA　9th'/Rank No. 9 in the finalist "
                                 Case 3 : RichTextBox2.Text = RichTextBox2.Text + ControlChars.NewLine + "You are" + ControlChars.NewLine + " 'MAEGASHIRA　8th'/Rank No. 8 in the finalist "
                             End Select

@@ -193,6 +193,7 @@ Partial Public Class Form1
             pi.MakeTransparent(Color.White)
             g.DrawImage(pi, 0, 0, PBox(i).Width, PBox(i).Height)
             g.Dispose()
+            pi.Dispose()
         Next i
     End Sub
 
@@ -274,8 +275,8 @@ Partial Public Class Form1
                     End If
                     If ptB2 < 50 Then
                         If KindA(ptB2) = 0 Then c = c + 1
-                        zero_check(PieceB)
                     End If
+                    zero_check(PieceB)
                     countnokori(KindA(PieceB))
                     countzennokori(11)
                     If zero > 1 And c > 0 Then

@@ -529,6 +529,7 @@ Partial Public Class Form1
                     bmp.MakeTransparent(System.Drawing.Color.White)
                     ggg.DrawImage(bmp, 0, 0, PBox(Tej(1)).Width, PBox(Tej(1)).Height)
                     ggg.Dispose()
+                    bmp.Dispose()
                     Tou(st + 2) = n
                     PBox(Tou(st - 1 + 2)).Image = PBw(Tou(st - 1 + 2)).Image
                     PBox(n).Image = PBg(n).Image
