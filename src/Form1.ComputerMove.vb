@@ -23,7 +23,6 @@ Partial Public Class Form1
                 crscore = 4000
                 hscore = 30
         End Select
-        Dim w1(2) As Integer
         Randomize()
         ' This is one of 11, 12 or 13, drawn afresh each turn. It is compared with PA to shorten
         ' the search at levels 1 and 2.
@@ -494,7 +493,6 @@ Partial Public Class Form1
 
         ' w is the pause in milliseconds between animated steps.
         w = 800
-        Dim old As Integer = 50
         st = 0
         If Tej(0) < 50 Then
             sound(12)
@@ -830,7 +828,6 @@ Partial Public Class Form1
     ''' 2000.
     ''' </summary>
     Private Sub check_Acrown(ByVal PB As Integer)
-        Dim gt As Boolean = PB = 50 Or PieceAbox(0, 0) = 50
         chkTonari(PB, PieceAbox(0, 0))
 
         ' ptB2 is checked only when ptB1 is 50, so an occupied ptB1 leaves Stp(1) unchanged even

@@ -9,8 +9,6 @@ Imports System.Resources
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     
-    'Define midi status entry 
-    Dim A As Integer, B As Integer, C As Integer, D As Integer
     Dim s As Integer
     Dim PC As Integer
     Dim zi As Integer, zj As Integer
@@ -123,36 +121,30 @@ Partial Public Class Form1
 
     End Sub
     Private Sub midi_on(ByVal n As Integer)
-        Dim dwMsg As Int32 = &H73C
-        Dim retval As Integer
-
         ' MIDI short message packed low byte first: status &H90 (note on, channel 1), note &H3C +
         ' n, velocity &H7F. For n = 2 this gives &H7F3E90, note 62 at velocity 127. n above 67
         ' carries into the velocity byte.
-        dwMsg = &H7F3C90 + (n * &H100)
-        retval = midiOutShortMsg(hMidiOut, dwMsg)
+        midiOutShortMsg(hMidiOut, &H7F3C90 + (n * &H100))
   End Sub
     Private Sub btnInst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInst.Click
         Dim v As Integer
         ' Val gives 0 for blank or non-numeric text. Values outside 0 to 127 spill into the next
         ' message byte.
         v = Val(txtInst.Text)
-        Dim retval As Integer
         ' &HC0 is a program change on channel 1, and the instrument number goes in the second
         ' byte.
-        retval = midiOutShortMsg(hMidiOut, &HC0 + (v * &H100))
+        midiOutShortMsg(hMidiOut, &HC0 + (v * &H100))
 
     End Sub
 
     Private Sub midi_off(ByVal n As Integer)
         ' A note on with velocity 0 acts as note off in MIDI. n must match the value passed to
         ' midi_on to stop the same note.
-        Dim dwMsg As Int32 = &H3C90 + (n * &H100)
-        Dim retval As Integer = midiOutShortMsg(hMidiOut, dwMsg)
+        midiOutShortMsg(hMidiOut, &H3C90 + (n * &H100))
     End Sub
     Private Sub Form1_closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         ' At the end of the function close the MIDI port
-        Dim ret As Integer = midiOutClose(hMidiOut)
+        midiOutClose(hMidiOut)
         ' With no arguments this closes every file opened through FileOpen.
         FileClose()
     End Sub
@@ -379,13 +371,6 @@ Partial Public Class Form1
 
     Private Sub MenuItem28_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
 
-        ' Each value is stored shifted by its own offset, so a reader must subtract 19, 45, 10 and
-        ' 25. For example, lang 2 is written as 21.
-        A = lang + 19
-        B = narabe + 45
-        C = lvl + 10
-        D = Koma + 25
-
         fnum2 = FreeFile()
         curdir21 = IO.Directory.GetCurrentDirectory()
         TextBox1.Text = " curdir21," & curdir21
@@ -397,13 +382,15 @@ Partial Public Class Form1
         For i = 0 To 19
             Print(fnum2, "")
         Next i
-        PrintLine(fnum2, A)
-        PrintLine(fnum2, B)
-        PrintLine(fnum2, C)
+        ' Each value is stored shifted by its own offset, so a reader must subtract 19, 45, 10 and
+        ' 25. For example, lang 2 is written as 21.
+        PrintLine(fnum2, lang + 19)
+        PrintLine(fnum2, narabe + 45)
+        PrintLine(fnum2, lvl + 10)
         ' The checkbox is written as a Boolean line, not a number, between the level and Koma
         ' lines.
         PrintLine(fnum2, Checksound.Checked)
-        PrintLine(fnum2, D)
+        PrintLine(fnum2, Koma + 25)
         For i = 0 To 14
             ' Each result is shifted by its row index. For example, Sc(3) = 2 is written as 5, so
             ' the reader must subtract i.
@@ -419,10 +406,6 @@ Partial Public Class Form1
 
         ' This writes the same file layout as MenuItem28_Click_1, so both must change together or
         ' saved scores will not read back.
-        A = lang + 19
-        B = narabe + 45
-        C = lvl + 10
-        D = Koma + 25
         fnum2 = FreeFile()
         curdir21 = IO.Directory.GetCurrentDirectory()
         TextBox1.Text = " curdir21," & curdir21
@@ -433,11 +416,11 @@ Partial Public Class Form1
         For i = 0 To 19
             Print(fnum2, "")
         Next i
-        PrintLine(fnum2, A)
-        PrintLine(fnum2, B)
-        PrintLine(fnum2, C)
+        PrintLine(fnum2, lang + 19)
+        PrintLine(fnum2, narabe + 45)
+        PrintLine(fnum2, lvl + 10)
         PrintLine(fnum2, Checksound.Checked)
-        PrintLine(fnum2, D)
+        PrintLine(fnum2, Koma + 25)
         For i = 0 To 14
             PrintLine(fnum2, Sc(i) + i)
         Next i

@@ -442,7 +442,7 @@ Partial Public Class Form1
             ' taken, Tou(st) still holds its earlier value.
             Tou(st) = n
         Else
-            If KindA(n) = 18 Then PBox(n).Image = PBg(n).Image : PBox(n).Refresh() : PB = KindA(n) : Dim c As Graphics = PBox(n).CreateGraphics : c.Dispose()
+            If KindA(n) = 18 Then PBox(n).Image = PBg(n).Image : PBox(n).Refresh() : PB = KindA(n)
             ' Cyclic rule for kinds 1 to 3: (PA + 1) Mod 3 + 11 gives the only computer kind PA
             ' can take besides the crown, 18. For example, PA 1 takes 13 ((2 Mod 3) + 11), PA 2
             ' takes 11 ((3 Mod 3) + 11) and PA 3 takes 12 ((4 Mod 3) + 11). Kind 8 never reaches

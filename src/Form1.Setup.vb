@@ -87,7 +87,6 @@ Partial Public Class Form1
 
 
         Dim n As Short
-        Dim rc As Integer
         n = midiOutGetNumDevs()
         ' With no MIDI device midiOutOpen is never called; the settings below are applied either
         ' way.
@@ -96,7 +95,7 @@ Partial Public Class Form1
         Else
             ' Device ID -1 selects the MIDI mapper. The handle comes back through hMidiOut by
             ' reference.
-            rc = midiOutOpen(hMidiOut, -1, 0, 0, 0)
+            midiOutOpen(hMidiOut, -1, 0, 0, 0)
         End If
         RichTextBox3.Visible = False
         RichTextBox1.Visible = False
@@ -178,7 +177,6 @@ Partial Public Class Form1
         For i = 0 To 9
 
             KindA(i) = r(i)
-            t = KindA(i)
         Next
 
         ' The reset must run before the fill loop, because each kind takes the first column still

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSTART_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSTART.MouseDown
         Dim i, j As Integer
-        Dim sl1, sl2 As Integer
+        Dim sl2 As Integer
         RichTextBox1.Visible = False
         RichTextBox2.Visible = False
         test = 0
@@ -192,7 +192,6 @@ Partial Public Class Form1
             Else
                 ckoma_narabe()
             End If
-            sl1 = 10
             sl2 = 10
 
             ' Reflects the layout through the centre (cell i takes cell 24 - i, so 0 takes 24 and
@@ -220,12 +219,6 @@ Partial Public Class Form1
             End If
 
             make_Table()
-            For i = 0 To 24
-                KindB(i) = KindA(i)
-            Next
-            For i = 0 To 24
-                KindA(i) = KindB(i)
-            Next
             ' KindD keeps the finished starting layout.
             For i = 0 To 24
                 KindD(i) = KindA(i)
@@ -575,8 +568,6 @@ p3:
             For i = 0 To 24
                 KindC(i) = KindA(i)
             Next
-            Dim kind1(9) As Integer
-            Dim kind2(9) As Integer
 
             Select Case Tj
                 Case 1
