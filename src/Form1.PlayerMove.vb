@@ -35,8 +35,6 @@ Partial Public Class Form1
                         PA = KindA(n)
                         pt0 = n
                         st = st + 1
-                    Else
-                        st = st
                     End If
                     ' Each state plays its own pair of notes, 50 ms apiece, whether or not the
                     ' click was accepted.
@@ -82,8 +80,6 @@ Partial Public Class Form1
                         ' then DrawBoard repaints the board.
                         PBox(n).Image = PBg(n).Image
                         Call DrawBoard()
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(38)
@@ -118,8 +114,6 @@ Partial Public Class Form1
                             KindA(pt1) = 0
                             KindA(pt2) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     ElseIf (PA = 8) Then
                         ' In states 2 and 4, kind 8 may take any piece whose kind is above 10.
@@ -130,11 +124,7 @@ Partial Public Class Form1
                             KindA(pt1) = 0
                             KindA(pt2) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(40)
@@ -200,8 +190,6 @@ Partial Public Class Form1
 
                             End If
                             st = st + 1
-                        Else
-                            st = st
                         End If
 
                     End If
@@ -223,8 +211,6 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt4) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     ElseIf (PA = 8) Then
                         If (a * b = 0 And KindA(n) > 10 And zero > 0) Then
@@ -234,11 +220,7 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt4) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(40)
@@ -293,8 +275,6 @@ Partial Public Class Form1
                                 Call sleep(800)
                             End If
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     End If
 
@@ -315,8 +295,6 @@ Partial Public Class Form1
                             pt6 = n
                             KindA(pt6) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     ElseIf (PA = 8) Then
                         ' From state 6 on, kind 8 is limited to kinds 11, 12, 13 and 18. This is
@@ -328,11 +306,7 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt6) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(36)
@@ -385,8 +359,6 @@ Partial Public Class Form1
                                 Call sleep(800)
                             End If
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     End If
 
@@ -408,8 +380,6 @@ Partial Public Class Form1
                             KindA(pt8) = PA
                             st = st + 1
 
-                        Else
-                            st = st
                         End If
                     ElseIf (PA = 8) Then
                         If (a * b = 0 And (KindA(n) = 11 Or KindA(n) = 12 Or KindA(n) = 13 Or KindA(n) = 18) And zero > 0) Then
@@ -419,11 +389,7 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt8) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(40)
@@ -477,8 +443,6 @@ Partial Public Class Form1
 
                             End If
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     End If
 
@@ -499,8 +463,6 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt10) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     ElseIf (PA = 8) Then
                         If (a * b = 0 And (KindA(n) = 11 Or KindA(n) = 12 Or KindA(n) = 13 Or KindA(n) = 18) And zero > 0) Then
@@ -510,11 +472,7 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt10) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(40)
@@ -569,8 +527,6 @@ Partial Public Class Form1
                                 Call make_white()
                             End If
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     End If
 
@@ -592,8 +548,6 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt12) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
                     ElseIf (PA = 8) Then
                         If (a * b = 0 And (KindA(n) = 11 Or KindA(n) = 12 Or KindA(n) = 13 Or KindA(n) = 18) And zero > 0) Then
@@ -603,11 +557,7 @@ Partial Public Class Form1
                             PB = KindA(n)
                             KindA(pt12) = PA
                             st = st + 1
-                        Else
-                            st = st
                         End If
-                    Else
-                        st = st
                     End If
                     If Checksound.Checked = True Then
                         Call midi_on(40)
@@ -665,8 +615,6 @@ Partial Public Class Form1
                                 ' change nothing on the board here.
                                 st = st + 1
                             End If
-                        Else
-                            st = st
                         End If
 
                     End If

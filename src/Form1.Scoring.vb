@@ -354,8 +354,6 @@ Partial Public Class Form1
                                 ' Each threat costs 60 * zflg, which is 3000 on Level 1 and 9000
                                 ' on Levels 2 and 3.
                                 crownscore = crownscore - 60 * zflg
-                            Else
-                                crownscore = crownscore - 0
                             End If
                         Next j
                     Next i
@@ -371,8 +369,6 @@ Partial Public Class Form1
                             If zero > 1 And ta > 0 Or zero > 0 And ta > 0 And sbs = 1 Then
                                 kikenflg = 2
                                 crownscore = crownscore - 60 * zflg
-                            Else
-                                crownscore = crownscore + 0
                             End If
                         End If
                     Next
@@ -424,8 +420,6 @@ Partial Public Class Form1
                                         End If
                                     End If
                                 End If
-                            Else
-                                hirascore = hirascore - 0
                             End If
                         End If
                     Next j
@@ -445,12 +439,9 @@ Partial Public Class Form1
                                     hirascore = hirascore - bou * 4 * (4 - Knokori) * (10 - Kzennokori)
                                 End If
                             End If
-                            hirascore = hirascore - 0
                         Else
                             If zero = 1 And ta > 0 And sbs = 0 Then
                                 hirascore = hirascore - bou * (4 - Knokori) * (10 - Kzennokori)
-                            Else
-                                hirascore = hirascore - 0
                             End If
                         End If
                     End If
@@ -522,8 +513,6 @@ Partial Public Class Form1
                                 mcs = 0
                                 kou = 0
                                 stpfl = 0
-                                mcs = 0
-                                mpt = mpt
                                 pbj = 50
                                 zf = 50
                             End If
@@ -557,7 +546,6 @@ Partial Public Class Form1
                                     zf = j
                                 Else
                                     kou = 0
-                                    mcs = mcs + 0
                                     mpt = 50
                                     pbj = 50
                                     zf = 50
@@ -721,8 +709,6 @@ Partial Public Class Form1
         If ptB2 < 50 Then
             If KindA(ptB2) = 0 Then
                 Stp(j - 1) = ptB2
-            Else
-                Stp(j - 1) = Stp(j - 1)
             End If
         End If
         For zi = 2 To (1 + intNextpoint(Stp(j), 1))

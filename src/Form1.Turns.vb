@@ -454,8 +454,6 @@ PicB8.Click, PicB9.Click
             Tj = Tj + 1
             flag1 = 0
             KindA(n) = Tg
-        Else
-            Tj = Tj
         End If
     End Sub
     Private Sub Piece_BArrange(ByVal n As Integer)
@@ -551,7 +549,6 @@ PicB8.Click, PicB9.Click
 
         End Select
 p3:
-        KindA(n) = KindA(n)
         sleep(200)
         Piece_BArrange(n)
 
