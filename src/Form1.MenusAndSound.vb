@@ -36,7 +36,7 @@ Partial Public Class Form1
                Nopiecepoint(zj - 2) = intNextpoint(B, zj)
           End If
       Next zj
-    End Sub 'zero_Satllite()    
+    End Sub 'zero_Satellite()
 
     ''' <summary>
     ''' Builds lookup tables of board squares 0 to 24 by piece kind. Row 0 takes the single kind 8
@@ -369,7 +369,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem28_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
+    Private Sub MenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
 
         fnum2 = FreeFile()
         curdir21 = IO.Directory.GetCurrentDirectory()
@@ -401,10 +401,10 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
+    Private Sub MenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
 
 
-        ' This writes the same file layout as MenuItem28_Click_1, so both must change together or
+        ' This writes the same file layout as MenuItem28_Click, so both must change together or
         ' saved scores will not read back.
         fnum2 = FreeFile()
         curdir21 = IO.Directory.GetCurrentDirectory()

@@ -12,7 +12,7 @@ Partial Public Class Form1
 
     Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
 
-#Region "```Other```"
+#Region "Other"
 
 #Region "FINAL_COMMENT"
 
@@ -388,7 +388,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "ANALYZE" 'FIRST_STEP
+#Region "FIRST_STEP"
 
     ''' <summary>
     ''' Completes a step onto cell n. It records the cell, shows an empty target as plain
